@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnPlay As Windows.Forms.Button
+    Friend WithEvents lblTitle1 As Windows.Forms.Label
+    Friend WithEvents lblTitle2 As Windows.Forms.Label
+    Friend WithEvents lblTitle3 As Windows.Forms.Label
+    Friend WithEvents lblTitle4 As Windows.Forms.Label
+    Friend WithEvents timCountdown As Windows.Forms.Timer
+    Friend WithEvents lblLevel1_4 As Windows.Forms.Label
+    Friend WithEvents lblLevel1_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel1_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel1_1 As Windows.Forms.Label
+    Friend WithEvents btnNextLevel2 As Windows.Forms.Button
+    Friend WithEvents btnReset1 As Windows.Forms.Button
+    Friend WithEvents lblLevel2_4 As Windows.Forms.Label
+    Friend WithEvents lblLevel2_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel2_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel2_1 As Windows.Forms.Label
+    Friend WithEvents btnReset2 As Windows.Forms.Button
+    Friend WithEvents lblLevel3_4 As Windows.Forms.Label
+    Friend WithEvents lblLevel3_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel3_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel3_1 As Windows.Forms.Label
+    Friend WithEvents lblMessage1 As Windows.Forms.Label
+    Friend WithEvents lblMessage2 As Windows.Forms.Label
+    Friend WithEvents btnReset3 As Windows.Forms.Button
+    Friend WithEvents btnNextLevel4 As Windows.Forms.Button
+    Friend WithEvents btnNextLevel3 As Windows.Forms.Button
+    Friend WithEvents lblLevel4_1 As Windows.Forms.Label
+    Friend WithEvents lblLevel4_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel4_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel4_4 As Windows.Forms.Label
+    Friend WithEvents btnNextLevel5 As Windows.Forms.Button
+    Friend WithEvents btnReset4 As Windows.Forms.Button
+    Friend WithEvents btnReset5 As Windows.Forms.Button
+    Friend WithEvents btnNextLevel6 As Windows.Forms.Button
+    Friend WithEvents lblLevel5_1 As Windows.Forms.Label
+    Friend WithEvents lblLevel5_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel5_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel5_4 As Windows.Forms.Label
+    Friend WithEvents lblLevel6_1 As Windows.Forms.Label
+    Friend WithEvents lblLevel6_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel6_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel6_4 As Windows.Forms.Label
+    Friend WithEvents btnReset6 As Windows.Forms.Button
+    Friend WithEvents btnNextLevel7 As Windows.Forms.Button
+    Friend WithEvents btnReset7 As Windows.Forms.Button
+    Friend WithEvents btnNextLevel8 As Windows.Forms.Button
+    Friend WithEvents lblLevel7_1 As Windows.Forms.Label
+    Friend WithEvents lblLevel7_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel7_3 As Windows.Forms.Label
+    Friend WithEvents lblLevel7_4 As Windows.Forms.Label
+    Friend WithEvents lblLevel8_1 As Windows.Forms.Label
+    Friend WithEvents lblLevel8_2 As Windows.Forms.Label
+    Friend WithEvents lblLevel8_3 As Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblLevel8_4 As Label
+    Friend WithEvents btnReset8 As Button
+    Friend WithEvents btnNextLevel9 As Button
+    Friend WithEvents lblLevel9_1 As Label
+    Friend WithEvents lblLevel9_2 As Label
+    Friend WithEvents lblLevel9_3 As Label
+    Friend WithEvents lblLevel9_4 As Label
+    Friend WithEvents btnReset9 As Button
+    Friend WithEvents btnNextLevel10 As Button
+    Friend WithEvents timLevel9_Ones As Timer
+    Friend WithEvents btnReset10 As Button
+    Friend WithEvents btnNextLevel11 As Button
+    Friend WithEvents lblLevel10_1 As Label
+    Friend WithEvents lblLevel10_2 As Label
+    Friend WithEvents lblLevel10_3 As Label
+    Friend WithEvents lblLevel10_4 As Label
+    Friend WithEvents timLevel10_Tens As Timer
+    Friend WithEvents timLevel10_Ones As Timer
+    Friend WithEvents btnReset11 As Button
+    Friend WithEvents btnNextLevel12 As Button
+    Friend WithEvents lblLevel11_1 As Label
+    Friend WithEvents lblLevel11_2 As Label
+    Friend WithEvents lblLevel11_3 As Label
+    Friend WithEvents lblLevel11_4 As Label
+    Friend WithEvents timLevel11_Thousands As Timer
+    Friend WithEvents lblLevel12_1 As Label
+    Friend WithEvents lblLevel12_2 As Label
+    Friend WithEvents lblLevel12_3 As Label
+    Friend WithEvents lblLevel12_4 As Label
+    Friend WithEvents btnReset12 As Button
+    Friend WithEvents btnNextLevel13 As Button
+    Friend WithEvents timLevel12_Hundreds As Timer
+    Friend WithEvents lblLevel13_1 As Label
+    Friend WithEvents lblLevel13_2 As Label
+    Friend WithEvents lblLevel13_3 As Label
+    Friend WithEvents lblLevel13_4 As Label
+    Friend WithEvents btnReset13 As Button
+    Friend WithEvents btnNextLevel14 As Button
+    Friend WithEvents timLevel13_Thousands As Timer
+    Friend WithEvents btnReset14 As Button
+    Friend WithEvents btnNextLevel15 As Button
+    Friend WithEvents lblLevel14_1 As Label
+    Friend WithEvents lblLevel14_2 As Label
+    Friend WithEvents lblLevel14_3 As Label
+    Friend WithEvents lblLevel14_4 As Label
+    Friend WithEvents lblLevel15_1 As Label
+    Friend WithEvents lblLevel15_2 As Label
+    Friend WithEvents lblLevel15_3 As Label
+End Class
