@@ -96,6 +96,8 @@ Partial Public Class Form1
         level15_hundreds = 0
         level15_tens = 1001
         level15_ones = 4
+        level15_thou_tens_swap = False
+        level15_hund_ones_swap = False
 
         lblLevel15_1.Text = (level15_thousands Mod 10)
         lblLevel15_2.Text = (level15_hundreds Mod 10)
@@ -208,6 +210,7 @@ Partial Public Class Form1
         level16_tens = 1001
         level16_ones = 5
         level16_tens_loop = True
+        level16_hund_ones_swap = False
 
         lblLevel16_1.Text = (level16_thousands Mod 10)
         lblLevel16_2.Text = (level16_hundreds Mod 10)
