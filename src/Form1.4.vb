@@ -180,8 +180,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub lblLevel16_4_Click(sender As Object, e As EventArgs) Handles lblLevel16_4.Click
-        ' Each click flips the flag and sets timLevel16_Tens.Enabled to match. Other handlers set
-        ' the flag without touching the timer.
+        ' Each click flips the flag and sets timLevel16_Tens.Enabled to match. btnNextLevel16_Click
+        ' sets the flag without touching the timer.
         If level16_tens_loop = False Then
             timLevel16_Tens.Enabled = True
 
@@ -210,6 +210,7 @@ Partial Public Class Form1
         level16_tens = 1001
         level16_ones = 5
         level16_tens_loop = True
+        timLevel16_Tens.Enabled = True
         level16_hund_ones_swap = False
 
         lblLevel16_1.Text = (level16_thousands Mod 10)
@@ -467,7 +468,8 @@ Partial Public Class Form1
 
     Private Sub btnReset19_Click(sender As Object, e As EventArgs) Handles btnReset19.Click
         level19_hundreds = 0
-        level19_tens = 1
+        ' Tens starts at 1001 so tile 2's decrements keep it positive for Mod 10.
+        level19_tens = 1001
         level19_ones = 8
 
         lblLevel19_2.Text = (level19_hundreds Mod 10)

@@ -76,7 +76,7 @@ Partial Public Class Form1
     Dim level18_tens_switch As Boolean
 
     Dim level19_hundreds As Integer
-    Dim level19_tens As Integer = 1
+    Dim level19_tens As Integer = 1001
     Dim level19_ones As Integer = 8
 
     Dim level20_thousands As Integer = 1002

@@ -264,4 +264,15 @@ Public Class GameTests
         End Using
     End Sub
 
+    <Fact>
+    Sub AStepDownBelowZeroShowsADigit()
+        Using form = Reached(19)
+            Play(form, 19, "2x2 1x1")
+            Assert.Equal("2098", Digits(form, 19))
+            Click(form.btnReset19)
+            Play(form, 19, "2x2 1x1")
+            Assert.Equal("2098", Digits(form, 19))
+        End Using
+    End Sub
+
 End Class
