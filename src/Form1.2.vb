@@ -451,7 +451,7 @@ Partial Public Class Form1
         lblLevel3_4.Text = level3_ones Mod 10
     End Sub
 
-    Private Sub lblLevel3_2Click(sender As Object, e As EventArgs) Handles lblLevel3_2.Click
+    Private Sub lblLevel3_2_Click(sender As Object, e As EventArgs) Handles lblLevel3_2.Click
         level3_tens -= 1
         lblLevel3_3.Text = level3_tens Mod 10
     End Sub
