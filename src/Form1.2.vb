@@ -513,7 +513,7 @@ Partial Public Class Form1
     ''' The start values display as 2, 0, 0, 3. To win, the tens need +2 clicks and the ones need 3
     ''' clicks down. Clicking the thousands or hundreds moves them off their correct digit.
     ''' </summary>
-    Dim level4_hundrends As Integer = 1000
+    Dim level4_hundreds As Integer = 1000
     Dim level4_tens As Integer = 0
     Dim level4_ones As Integer = 1003
 
@@ -537,19 +537,19 @@ Partial Public Class Form1
     End Sub
 
     Private Sub lblLevel4_4_Click(sender As Object, e As EventArgs) Handles lblLevel4_4.Click
-        level4_hundrends -= 1
-        lblLevel4_2.Text = level4_hundrends Mod 10
+        level4_hundreds -= 1
+        lblLevel4_2.Text = level4_hundreds Mod 10
     End Sub
 
     '-----------------------RESET LEVEL 4 COUNTER-----------------
     Private Sub btnReset4_Click(sender As Object, e As EventArgs) Handles btnReset4.Click
         level4_thousands = 2
-        level4_hundrends = 1000
+        level4_hundreds = 1000
         level4_tens = 0
         level4_ones = 1003
 
         lblLevel4_1.Text = level4_thousands Mod 10
-        lblLevel4_2.Text = level4_hundrends Mod 10
+        lblLevel4_2.Text = level4_hundreds Mod 10
         lblLevel4_3.Text = level4_tens Mod 10
         lblLevel4_4.Text = level4_ones Mod 10
 
