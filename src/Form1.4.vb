@@ -598,18 +598,18 @@ Partial Public Class Form1
     End Sub
 
     Private Sub timEnd_Tick(sender As Object, e As EventArgs) Handles timEnd.Tick
-        ' The timer is never stopped, so ends keeps counting. The >= tests keep each item shown
-        ' once it appears: the game label at tick 3, the name at tick 4 and the close button at
-        ' tick 6.
-        ends += 1
+        ' The timer is never stopped, so end_ticks keeps counting. The >= tests keep each item
+        ' shown once it appears: the game label at tick 3, the name at tick 4 and the close button
+        ' at tick 6.
+        end_ticks += 1
 
-        If ends >= 3 Then
+        If end_ticks >= 3 Then
             lblGame.Visible = True
         End If
-        If ends >= 4 Then
+        If end_ticks >= 4 Then
             lblName.Visible = True
         End If
-        If ends >= 6 Then
+        If end_ticks >= 6 Then
             btnClose.Visible = True
             btnClose.Enabled = True
         End If

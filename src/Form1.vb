@@ -85,9 +85,9 @@ Partial Public Class Form1
     Dim level20_ones As Integer = 9
 
     ''' <summary>
-    ''' ends starts at 0 and counts the ticks of timEnd.
+    ''' end_ticks starts at 0 and counts the ticks of timEnd.
     ''' </summary>
-    Dim ends As Integer
+    Dim end_ticks As Integer
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
